@@ -1,4 +1,4 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Friend Class FChainsManager
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Friend Class FChainsManager
 	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
 	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()

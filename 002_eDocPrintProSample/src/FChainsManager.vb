@@ -1,9 +1,8 @@
 Option Strict Off
 Option Explicit On
-Imports EDocPort.ChainsManager
 
 
-Friend Class FChainsManager
+Partial Friend Class FChainsManager
 	Inherits System.Windows.Forms.Form
 	
 	''' <summary>
@@ -149,7 +148,7 @@ Friend Class FChainsManager
 				ListPlgs.SetItemChecked(j, False)
 			Next 
 			
-			For i As Short = 0 To ChMan.GetChainPluginsCount(TChName.Text)
+			For i As Short = 0 To ChMan.GetChainPluginsCount(TChName.Text) - 1
 				
 				For j As Short = 0 To ListPlgs.Items.Count - 1
 					
@@ -173,7 +172,7 @@ Friend Class FChainsManager
 		
 		If ListChains.SelectedIndex >= 0 Then
 			
-			If ListPlgs.GetItemChecked(eventArgs.Index) Then
+			If eventArgs.NewValue = System.Windows.Forms.CheckState.Checked Then
 				
 				ChMan.AppendChainPlugin(TChName.Text, Microsoft.VisualBasic.Compatibility.VB6.Support.GetItemString(ListPlgs, eventArgs.Index))
 				

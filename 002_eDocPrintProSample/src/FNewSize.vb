@@ -9,7 +9,7 @@ Friend Class FNewSize
 
     Private Sub BCan_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BCan.Click
         retVal = False
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub BOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BOk.Click
@@ -20,8 +20,9 @@ Friend Class FNewSize
         paperWidth = TWidth.Text
         paperHeight = THeight.Text
         paperUnit = CUnit.Text
-        ' Hiding keeps the fields readable by the caller.
-        Me.Hide()
+        ' Closing a modal dialog only hides it, which keeps the fields readable by the caller and
+        ' enables the caller's form again.
+        Me.Close()
     End Sub
 
 End Class

@@ -486,7 +486,7 @@ Partial Friend Class eDocPrintProForm
 		End If
 	End Sub
 
-	Private Sub eDoc_OnEndDocPort()
+	Private Sub eDoc_OnEndDocPort() Handles eDoc.OnEndDocPort
 		Dim i As Short
 		Dim number As Integer
 		Dim msg As String
@@ -512,7 +512,7 @@ Partial Friend Class eDocPrintProForm
 		TEvents.Text = msg
 	End Sub
 
-	Private Sub eDoc_OnStartDocPort()
+	Private Sub eDoc_OnStartDocPort() Handles eDoc.OnStartDocPort
 		' Each new job overwrites the event box, so the log only ever holds the latest job.
 		TEvents.Text = "Event: startDoc  printer: " & eDoc.GetPrinterName() & Chr(13) & Chr(10) & _
 					   "Doc name: " & eDoc.GetDocName() & _
