@@ -55,10 +55,14 @@ namespace EDocPort {
             foreach (KeyValuePair<string, string> printer in printers) {
                 if (!Directory.Exists(printer.Value)) continue;
                 foreach (string path in Directory.GetFiles(printer.Value, "job-*.*").Where(path => path.EndsWith(".start") || path.EndsWith(".end"))
-                                                 .OrderBy(path => int.Parse(Path.GetFileNameWithoutExtension(path).Substring(4)))
+                                                 .OrderBy(JobId)
                                                  .ThenBy(path => path.EndsWith(".end")))
                     yield return new KeyValuePair<string, string>(printer.Key, path);
             }
+        }
+
+        static int JobId(string marker) {
+            return int.Parse(Path.GetFileNameWithoutExtension(marker).Substring(4));
         }
 
         void Poll() {
@@ -66,9 +70,9 @@ namespace EDocPort {
                 foreach (KeyValuePair<string, string> marker in Markers().ToList()) {
                     if (!seen.Add(marker.Value)) continue;
                     string printer = marker.Key;
-                    if (!bool.Parse((string)Settings.Load(printer).Root.Element("action").Attribute("fireEvents"))) continue;
+                    if (!new ActionPageClass(printer).fireEvents) continue;
                     string[] lines = File.ReadAllLines(marker.Value);
-                    int id = int.Parse(Path.GetFileNameWithoutExtension(marker.Value).Substring(4));
+                    int id = JobId(marker.Value);
                     bool end = marker.Value.EndsWith(".end");
                     SendOrPostCallback raise = state => {
                         printerName = printer;
