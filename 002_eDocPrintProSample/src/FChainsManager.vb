@@ -144,6 +144,9 @@ Partial Friend Class FChainsManager
 				ChDelDoc.CheckState = System.Windows.Forms.CheckState.Checked
 			End If
 			
+			' Filling the list for the picked chain must not reach the manager as the user's ticks do.
+			RemoveHandler ListPlgs.ItemCheck, AddressOf ListPlgs_ItemCheck
+			
 			For j As Short = 0 To ListPlgs.Items.Count - 1
 				ListPlgs.SetItemChecked(j, False)
 			Next 
@@ -161,6 +164,8 @@ Partial Friend Class FChainsManager
 				Next 
 				
 			Next 
+			
+			AddHandler ListPlgs.ItemCheck, AddressOf ListPlgs_ItemCheck
 			
 		End If
 		

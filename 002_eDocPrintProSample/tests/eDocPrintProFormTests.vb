@@ -249,6 +249,7 @@ Public Class eDocPrintProFormTests
     <Fact>
     Public Sub ChainsManagerEditsTheChainsThatPlugInsListsAndStoresAsCurrent()
         Dim form = Start()
+        Dim picked As String = Nothing
         ClickAnswering(form.BChainsMgr, Sub(dialog)
                                             Dim chains = CType(dialog, FChainsManager)
                                             chains.BChGet.PerformClick()
@@ -257,11 +258,16 @@ Public Class eDocPrintProFormTests
                                             chains.BChAdd.PerformClick()
                                             chains.ListPlgs.SetItemChecked(chains.ListPlgs.Items.IndexOf("Watermark"), True)
                                             chains.ListPlgs.SetItemChecked(chains.ListPlgs.Items.IndexOf("Email"), True)
+                                            chains.ListPlgs.SetItemChecked(chains.ListPlgs.Items.IndexOf("Archive"), True)
                                             chains.ListPlgs.SetItemChecked(chains.ListPlgs.Items.IndexOf("Watermark"), False)
                                             chains.ChDelDoc.CheckState = CheckState.Checked
+                                            chains.ListChains.SelectedIndex = 0
+                                            picked = String.Join(",", Items(chains.ListPlgs.CheckedItems))
+                                            chains.ListChains.SelectedIndex = 1
                                             chains.BChSet.PerformClick()
                                             chains.Close()
                                         End Sub)
+        Assert.Equal("Archive", picked)
         Click(form.BPlGet)
         Assert.Equal({"Default", "Mail"}, Items(form.ComboChains.Items))
         Assert.Equal("Default", form.ComboChains.Text)
@@ -275,8 +281,10 @@ Public Class eDocPrintProFormTests
         ClickAnswering(form.BChainsMgr, Sub(dialog)
                                             Dim chains = CType(dialog, FChainsManager)
                                             chains.BChGet.PerformClick()
+                                            chains.ListChains.SelectedIndex = 0
+                                            picked = String.Join(",", Items(chains.ListPlgs.CheckedItems))
                                             chains.ListChains.SelectedIndex = 1
-                                            shown = {chains.TChDesc.Text, chains.ChDelDoc.Checked.ToString(), String.Join(",", Items(chains.ListPlgs.CheckedItems))}
+                                            shown = {chains.TChDesc.Text, chains.ChDelDoc.Checked.ToString(), String.Join(",", Items(chains.ListPlgs.CheckedItems)), picked}
                                             chains.TChName.Text = "Post"
                                             chains.BChRen.PerformClick()
                                             chains.ListChains.SelectedIndex = 0
@@ -284,7 +292,7 @@ Public Class eDocPrintProFormTests
                                             chains.BChSet.PerformClick()
                                             chains.Close()
                                         End Sub)
-        Assert.Equal({"Send by mail", "True", "Email"}, shown)
+        Assert.Equal({"Send by mail", "True", "Email,Archive", "Archive"}, shown)
         Click(form.BPlGet)
         Assert.Equal({"Post"}, Items(form.ComboChains.Items))
     End Sub
