@@ -13,10 +13,11 @@ Friend Class FNewSize
     End Sub
 
     Private Sub BOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BOk.Click
+        ' Empty or non-numeric sizes keep the dialog open, so the user can correct them.
+        If Not IsNumeric(TWidth.Text) Or Not IsNumeric(THeight.Text) Then Exit Sub
         retVal = True
         paperName = TName.Text
-        ' Text converts to Double using the current culture; empty or non-numeric input throws
-        ' InvalidCastException.
+        ' Text converts to Double using the current culture.
         paperWidth = TWidth.Text
         paperHeight = THeight.Text
         paperUnit = CUnit.Text

@@ -92,7 +92,7 @@ L0:
     '==============================================================================
     Private Sub BDelPs_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BDelPs.Click
         Dim IndSiz As Short
-        If LayPg Is Nothing Then Exit Sub
+        If LayPg Is Nothing Or CPgSiz.SelectedIndex < 0 Then Exit Sub
         IndSiz = CShort(CPgSiz.SelectedIndex)
         ' The layout page and the combo box are changed by the same index, so both lists must stay
         ' in the same order for later deletes to hit the right paper size.
@@ -229,8 +229,9 @@ L0:
     '==============================================================================
     Private Sub BNewPs_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BNewPs.Click
         If LayPg Is Nothing Then Exit Sub
+        FNewSize.retVal = False
         FNewSize.ShowDialog()
-        ' Nothing is added if the dialog was cancelled.
+        ' Nothing is added if the dialog was cancelled or closed.
         If Not (FNewSize.retVal) Then Exit Sub
         ' New sizes are appended at the end, so the combo index stays aligned with the paper size
         ' index.

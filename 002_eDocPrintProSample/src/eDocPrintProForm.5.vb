@@ -171,7 +171,7 @@ Partial Friend Class eDocPrintProForm
 			End If
 			PdfPg.colorCompression = CPdCCp.SelectedIndex
 			PdfPg.colorDownsampleMethod = CPdCRs.SelectedIndex
-			PdfPg.colorResolution = CInt(TPdCRs.Text)
+			PdfPg.colorResolution = GetInt(TPdCRs, 100)
 			If CPdCPg.CheckState = System.Windows.Forms.CheckState.Checked Then
 				PdfPg.compressPages = True
 			Else
@@ -324,7 +324,7 @@ Partial Friend Class eDocPrintProForm
 			' The combo is zero-based but the PostScript level is stored one higher, so index 0
 			' becomes level 1. The EPS and PS pages below store the index unchanged.
 			DocPg.languageLevel = CPpLan.SelectedIndex + 1
-			DocPg.scaleLevel = CShort(TPpSca.Text)
+			DocPg.scaleLevel = GetInt(TPpSca, 100)
 			If CPpMir.CheckState = System.Windows.Forms.CheckState.Checked Then
 				DocPg.mirroredOutput = True
 			Else

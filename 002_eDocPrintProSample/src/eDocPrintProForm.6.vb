@@ -118,8 +118,7 @@ Partial Friend Class eDocPrintProForm
             CDsTyp.Items.RemoveAt(10)
         Loop
 
-        ' This local AOMgr hides the field, so picking another printer does not change the manager
-        ' used by the add-on lists.
+        ' This local AOMgr serves the file types only; the add-on lists are filled again below.
         Dim AOMgr As AddonsManager
         Dim AO As AddonItem
         AOMgr = eDoc.GetAddonsManager(LPrinters.Text)
@@ -129,5 +128,8 @@ Partial Friend Class eDocPrintProForm
                 CDsTyp.Items.Add(AO.GetExtensionName(CShort(j)))
             Next j
         Next i
+
+        ' Add-on lists already shown are filled again for the picked printer.
+        If Me.AOMgr IsNot Nothing Then ButtonAddOns_Click(sender, e)
     End Sub
 End Class

@@ -90,11 +90,14 @@ Public Class eDocPrintProFormTests
         ClickAnswering(form.BNewPs, Sub(dialog)
                                         Dim size = CType(dialog, FNewSize)
                                         size.TName.Text = "Card"
+                                        size.BOk.PerformClick()
+                                        Assert.True(size.Visible)
                                         size.TWidth.Text = "85"
                                         size.THeight.Text = "54"
                                         size.CUnit.Text = "mm"
                                         size.BOk.PerformClick()
                                     End Sub)
+        ClickAnswering(form.BNewPs, Sub(dialog) dialog.Close())
         form.CPgSiz.SelectedIndex = 1
         Click(form.BDelPs)
         Click(form.BSetLay)
@@ -117,6 +120,9 @@ Public Class eDocPrintProFormTests
         Click(form.BDelPs)
         Assert.Equal({"A4", "A5", "Letter"}, Items(form.CPgSiz.Items))
         Assert.Equal("A5", form.CPgSiz.Text)
+        form.CPgSiz.SelectedIndex = -1
+        Click(form.BDelPs)
+        Assert.Equal(3, form.CPgSiz.Items.Count)
     End Sub
 
     <Fact>
@@ -216,13 +222,21 @@ Public Class eDocPrintProFormTests
     End Sub
 
     <Fact>
-    Public Sub SettingAResolutionThatIsNoNumberStoresTheDefault()
+    Public Sub SettingAResolutionOrScaleThatIsNoNumberStoresTheDefault()
         Dim form = Start()
         Click(form.BBmGet)
         form.TBmBrs.Text = "abc"
         Click(form.BBmSet)
         Assert.Equal("300", form.TBmBrs.Text)
         Assert.Equal(300, New Port().GetBmpPage(Printer).bwResolution)
+        Click(form.BPdGet)
+        form.TPdCRs.Text = ""
+        Click(form.BPdSet)
+        Assert.Equal(100, New Port().GetPdfPage(Printer).colorResolution)
+        Click(form.BGetDoc)
+        form.TPpSca.Text = ""
+        Click(form.BSetDoc)
+        Assert.Equal(100, New Port().GetDocumentPage(Printer).scaleLevel)
     End Sub
 
     <Fact>
@@ -318,6 +332,24 @@ Public Class eDocPrintProFormTests
         form.ListBoxExtensions.SelectedIndex = 1
         form.ListBoxAOProps.SelectedIndex = 0
         Assert.Equal("3", form.TextBoxAOValue.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PickingAnotherPrinterFillsTheAddOnsListForIt()
+        Dim other As String = Printer & "2"
+        Process.Start("lpadmin", "-p " & other & " -E -v edocport:" & Path.GetTempPath()).WaitForExit()
+        Try
+            Dim port As New Port()
+            Dim settings = Xml.Linq.XDocument.Parse(port.SettingsToXmlString(other))
+            settings.Root.Element("addons").Elements("addon").First().Remove()
+            port.ApplyXmlString(settings.ToString())
+            Dim form = Start()
+            Click(form.ButtonAddOns)
+            form.LPrinters.SelectedItem = other
+            Assert.Equal({"Office export"}, Items(form.ListBoxAddOns.Items))
+        Finally
+            Process.Start("lpadmin", "-x " & other).WaitForExit()
+        End Try
     End Sub
 
     <Fact>

@@ -112,11 +112,11 @@ Public Class PrintDemo
         layoutPageNew = port.GetLayoutPage(currentPrinter)
         layoutPageNew.ReadSettings()
         ' Entries read "name (WxH units)". For "A4 (210x297 mm)", position is 3 and the name taken
-        ' is "A4", without the space. A paper entry must be selected, or position is -1 and
-        ' Substring throws.
+        ' is "A4", without the space. With no paper entry selected, position is -1 and the printer
+        ' keeps its paper.
         position = comboBoxPapers.Text.LastIndexOf("(")
 
-        layoutPageNew.paperSizeName = comboBoxPapers.Text.Substring(0, position - 1)
+        If position > 0 Then layoutPageNew.paperSizeName = comboBoxPapers.Text.Substring(0, position - 1)
 
         If radioButtonPortrait.Checked Then
             layoutPageNew.paperOrientation = EDocPort.layoutOrientation.lPortrait

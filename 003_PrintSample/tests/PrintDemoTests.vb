@@ -40,4 +40,15 @@ Public Class PrintDemoTests
         Assert.True(Find(Of RadioButton)(form, "radioButtonPortrait").Checked)
         Assert.Equal("A4 (210x297 mm)", Find(Of ComboBox)(form, "comboBoxPapers").Text)
     End Sub
+
+    <Fact>
+    Public Sub PrintWithNoPaperSelectedStillPrints()
+        Dim layout = New EDocPort.Port().GetLayoutPage(Printer)
+        layout.paperSizeName = "B5"
+        layout.WriteSettings()
+        Dim form = StartOnPrinter()
+        Assert.Equal(-1, Find(Of ComboBox)(form, "comboBoxPapers").SelectedIndex)
+        Find(Of Button)(form, "buttonPrint").PerformClick()
+        Assert.StartsWith("End printing ", Find(Of TextBox)(form, "textBoxEnd").Text)
+    End Sub
 End Class
