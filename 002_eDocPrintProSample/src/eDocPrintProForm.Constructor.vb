@@ -1,9 +1,3 @@
-Imports EDOCPORTLib.PrinterSetupConstants
-Imports EDOCPORTLib.AddPageConstants
-Imports EDOCPORTLib.EndDocConstants
-Imports EDOCPORTLib.DocumentSetupConstants
-Imports EDOCPORTLib.PrintOptionsConstants
-
 Partial Class eDocPrintProForm
     Inherits System.Windows.Forms.Form
 

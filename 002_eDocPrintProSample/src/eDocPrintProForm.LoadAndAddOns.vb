@@ -2,10 +2,6 @@ Option Strict On
 Option Explicit On
 
 Imports System
-Imports System.Windows.Forms.Form
-Imports System.ComponentModel.Container
-Imports System.ComponentModel.Component
-Imports System.Diagnostics.EventLog
 Imports EDocPort
 Partial Friend Class eDocPrintProForm
     Inherits System.Windows.Forms.Form
