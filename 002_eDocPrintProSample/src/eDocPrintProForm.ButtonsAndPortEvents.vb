@@ -439,11 +439,7 @@ Partial Friend Class eDocPrintProForm
 		LSize.Text = "(" & CustomWidth & "x" & Height & ") " & MeasureUnits
 	End Sub
 
-	''' <summary>
-	''' Despite the name, this handler writes the combo's format to the printer's PCL settings; it
-	''' never reads them.
-	''' </summary>
-	Private Sub CPlGet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CPlGet.Click
+	Private Sub CPlSet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CPlSet.Click
 		Dim pcl As PclPage
 		If LPrinters.Text <> "" Then
 			pcl = eDoc.GetPclPage(LPrinters.Text)
@@ -452,10 +448,7 @@ Partial Friend Class eDocPrintProForm
 		End If
 	End Sub
 
-	''' <summary>
-	''' Despite the name, this handler reads the PCL settings and shows them in the combo.
-	''' </summary>
-	Private Sub CPlSet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CPlSet.Click
+	Private Sub CPlGet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CPlGet.Click
 		Dim pcl As PclPage
 		If LPrinters.Text <> "" Then
 			pcl = eDoc.GetPclPage(LPrinters.Text)

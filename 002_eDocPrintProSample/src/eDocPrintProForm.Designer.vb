@@ -78,8 +78,8 @@ Partial Class eDocPrintProForm
     Public WithEvents Label24 As System.Windows.Forms.Label
     Public WithEvents _TbFf_TabPage5 As System.Windows.Forms.TabPage
     Public WithEvents CPlFmt As System.Windows.Forms.ComboBox
-    Public WithEvents CPlSet As System.Windows.Forms.Button
     Public WithEvents CPlGet As System.Windows.Forms.Button
+    Public WithEvents CPlSet As System.Windows.Forms.Button
     Public WithEvents Label27 As System.Windows.Forms.Label
     Public WithEvents _TbFf_TabPage6 As System.Windows.Forms.TabPage
     Public WithEvents CPsSet As System.Windows.Forms.Button

@@ -178,8 +178,8 @@ Partial Friend Class eDocPrintProForm
 		Me.Label24 = New System.Windows.Forms.Label
 		Me._TbFf_TabPage6 = New System.Windows.Forms.TabPage
 		Me.CPlFmt = New System.Windows.Forms.ComboBox
-		Me.CPlSet = New System.Windows.Forms.Button
 		Me.CPlGet = New System.Windows.Forms.Button
+		Me.CPlSet = New System.Windows.Forms.Button
 		Me.Label27 = New System.Windows.Forms.Label
 		Me._TbFf_TabPage7 = New System.Windows.Forms.TabPage
 		Me.CPsSet = New System.Windows.Forms.Button
@@ -2644,8 +2644,8 @@ Partial Friend Class eDocPrintProForm
 		'_TbFf_TabPage6
 		'
 		Me._TbFf_TabPage6.Controls.Add(Me.CPlFmt)
-		Me._TbFf_TabPage6.Controls.Add(Me.CPlSet)
 		Me._TbFf_TabPage6.Controls.Add(Me.CPlGet)
+		Me._TbFf_TabPage6.Controls.Add(Me.CPlSet)
 		Me._TbFf_TabPage6.Controls.Add(Me.Label27)
 		Me._TbFf_TabPage6.Location = New System.Drawing.Point(4, 22)
 		Me._TbFf_TabPage6.Name = "_TbFf_TabPage6"
@@ -2667,33 +2667,33 @@ Partial Friend Class eDocPrintProForm
 		Me.CPlFmt.Size = New System.Drawing.Size(137, 22)
 		Me.CPlFmt.TabIndex = 72
 		'
-		'CPlSet
-		'
-		Me.CPlSet.BackColor = System.Drawing.SystemColors.Control
-		Me.CPlSet.Cursor = System.Windows.Forms.Cursors.Default
-		Me.CPlSet.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.CPlSet.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.CPlSet.Location = New System.Drawing.Point(360, 156)
-		Me.CPlSet.Name = "CPlSet"
-		Me.CPlSet.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.CPlSet.Size = New System.Drawing.Size(81, 25)
-		Me.CPlSet.TabIndex = 71
-		Me.CPlSet.Text = "Get PCL"
-		Me.CPlSet.UseVisualStyleBackColor = False
-		'
 		'CPlGet
 		'
 		Me.CPlGet.BackColor = System.Drawing.SystemColors.Control
 		Me.CPlGet.Cursor = System.Windows.Forms.Cursors.Default
 		Me.CPlGet.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.CPlGet.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.CPlGet.Location = New System.Drawing.Point(360, 188)
+		Me.CPlGet.Location = New System.Drawing.Point(360, 156)
 		Me.CPlGet.Name = "CPlGet"
 		Me.CPlGet.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.CPlGet.Size = New System.Drawing.Size(81, 25)
-		Me.CPlGet.TabIndex = 70
-		Me.CPlGet.Text = "Set PCL"
+		Me.CPlGet.TabIndex = 71
+		Me.CPlGet.Text = "Get PCL"
 		Me.CPlGet.UseVisualStyleBackColor = False
+		'
+		'CPlSet
+		'
+		Me.CPlSet.BackColor = System.Drawing.SystemColors.Control
+		Me.CPlSet.Cursor = System.Windows.Forms.Cursors.Default
+		Me.CPlSet.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.CPlSet.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.CPlSet.Location = New System.Drawing.Point(360, 188)
+		Me.CPlSet.Name = "CPlSet"
+		Me.CPlSet.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.CPlSet.Size = New System.Drawing.Size(81, 25)
+		Me.CPlSet.TabIndex = 70
+		Me.CPlSet.Text = "Set PCL"
+		Me.CPlSet.UseVisualStyleBackColor = False
 		'
 		'Label27
 		'

@@ -196,14 +196,14 @@ Public Class eDocPrintProFormTests
         form.TPnBrs.Text = "600"
         Click(form.BPnSet)
         form.CPlFmt.SelectedIndex = 1
-        Click(form.CPlGet)
+        Click(form.CPlSet)
         form.CPsLev.SelectedIndex = 1
         Click(form.CPsSet)
         form.CepLev.SelectedIndex = 2
         Click(form.CEpSet)
 
         form = Start()
-        For Each getButton In {form.BPdGet, form.BTiGet, form.BJpGet, form.BBmGet, form.BPcGet, form.BPnGet, form.CPlSet, form.CPsGet, form.CEpGet}
+        For Each getButton In {form.BPdGet, form.BTiGet, form.BJpGet, form.BBmGet, form.BPcGet, form.BPnGet, form.CPlGet, form.CPsGet, form.CEpGet}
             Click(getButton)
         Next
         Assert.Equal({0, 6, 2}, {form.CPdCom.SelectedIndex, form.CPdGCp.SelectedIndex, form.CPdCsp.SelectedIndex})
