@@ -31,7 +31,7 @@ L0:
             CAcTyp.SelectedIndex = CInt(ActPg.actionType)
             TAcPro.Text = ActPg.processPath
             TAcCmd.Text = ActPg.commandLine
-            If (ActPg.fireEvents) Then CAvEve.CheckState = System.Windows.Forms.CheckState.Checked Else CAvEve.CheckState = System.Windows.Forms.CheckState.Unchecked
+            If (ActPg.fireEvents) Then CAcEve.CheckState = System.Windows.Forms.CheckState.Checked Else CAcEve.CheckState = System.Windows.Forms.CheckState.Unchecked
         End If
     End Sub
     '==============================================================================
@@ -45,7 +45,7 @@ L0:
             ActPg.actionType = CType(CAcTyp.SelectedIndex, actionTypes)
             ActPg.processPath = TAcPro.Text
             ActPg.commandLine = TAcCmd.Text
-            If (CAvEve.CheckState = System.Windows.Forms.CheckState.Checked) Then ActPg.fireEvents = True Else ActPg.fireEvents = False
+            If (CAcEve.CheckState = System.Windows.Forms.CheckState.Checked) Then ActPg.fireEvents = True Else ActPg.fireEvents = False
             ActPg.WriteSettings()
         End If
     End Sub

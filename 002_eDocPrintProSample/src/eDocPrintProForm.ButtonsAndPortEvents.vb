@@ -187,7 +187,7 @@ Partial Friend Class eDocPrintProForm
 			Else
 				PdfPg.subsetFonts = False
 			End If
-			pdfPg.colorSpace = CPdCsp.SelectedIndex
+			PdfPg.colorSpace = CPdCsp.SelectedIndex
 			If CPdC2r.CheckState = System.Windows.Forms.CheckState.Checked Then
 				PdfPg.convertCmyk2Rgb = True
 			Else

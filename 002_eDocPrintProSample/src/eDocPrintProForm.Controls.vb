@@ -36,7 +36,7 @@ Partial Friend Class eDocPrintProForm
     Public WithEvents TAcPro As System.Windows.Forms.TextBox
 
     Public WithEvents TAcCmd As System.Windows.Forms.TextBox
-    Public WithEvents CAvEve As System.Windows.Forms.CheckBox
+    Public WithEvents CAcEve As System.Windows.Forms.CheckBox
     Public WithEvents BAcSet As System.Windows.Forms.Button
     Public WithEvents BAcGet As System.Windows.Forms.Button
     Public WithEvents _TbPg_TabPage4 As System.Windows.Forms.TabPage

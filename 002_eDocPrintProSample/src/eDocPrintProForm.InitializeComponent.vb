@@ -199,7 +199,7 @@ Partial Friend Class eDocPrintProForm
 		Me.CAcTyp = New System.Windows.Forms.ComboBox
 		Me.TAcPro = New System.Windows.Forms.TextBox
 		Me.TAcCmd = New System.Windows.Forms.TextBox
-		Me.CAvEve = New System.Windows.Forms.CheckBox
+		Me.CAcEve = New System.Windows.Forms.CheckBox
 		Me.BAcSet = New System.Windows.Forms.Button
 		Me.BAcGet = New System.Windows.Forms.Button
 		Me._TbPg_TabPage5 = New System.Windows.Forms.TabPage
@@ -2851,7 +2851,7 @@ Partial Friend Class eDocPrintProForm
 		Me._TbPg_TabPage4.Controls.Add(Me.CAcTyp)
 		Me._TbPg_TabPage4.Controls.Add(Me.TAcPro)
 		Me._TbPg_TabPage4.Controls.Add(Me.TAcCmd)
-		Me._TbPg_TabPage4.Controls.Add(Me.CAvEve)
+		Me._TbPg_TabPage4.Controls.Add(Me.CAcEve)
 		Me._TbPg_TabPage4.Controls.Add(Me.BAcSet)
 		Me._TbPg_TabPage4.Controls.Add(Me.BAcGet)
 		Me._TbPg_TabPage4.Location = New System.Drawing.Point(4, 22)
@@ -2955,19 +2955,19 @@ Partial Friend Class eDocPrintProForm
 		Me.TAcCmd.Size = New System.Drawing.Size(245, 20)
 		Me.TAcCmd.TabIndex = 40
 		'
-		'CAvEve
+		'CAcEve
 		'
-		Me.CAvEve.BackColor = System.Drawing.SystemColors.Control
-		Me.CAvEve.Cursor = System.Windows.Forms.Cursors.Default
-		Me.CAvEve.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.CAvEve.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.CAvEve.Location = New System.Drawing.Point(28, 184)
-		Me.CAvEve.Name = "CAvEve"
-		Me.CAvEve.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.CAvEve.Size = New System.Drawing.Size(233, 21)
-		Me.CAvEve.TabIndex = 42
-		Me.CAvEve.Text = "Fire events to connected applications"
-		Me.CAvEve.UseVisualStyleBackColor = False
+		Me.CAcEve.BackColor = System.Drawing.SystemColors.Control
+		Me.CAcEve.Cursor = System.Windows.Forms.Cursors.Default
+		Me.CAcEve.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.CAcEve.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.CAcEve.Location = New System.Drawing.Point(28, 184)
+		Me.CAcEve.Name = "CAcEve"
+		Me.CAcEve.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.CAcEve.Size = New System.Drawing.Size(233, 21)
+		Me.CAcEve.TabIndex = 42
+		Me.CAcEve.Text = "Fire events to connected applications"
+		Me.CAcEve.UseVisualStyleBackColor = False
 		'
 		'BAcSet
 		'

@@ -248,7 +248,7 @@ Public Class eDocPrintProFormTests
         form.CAcTyp.SelectedIndex = 0
         form.TAcPro.Text = "/usr/bin/true"
         form.TAcCmd.Text = "%f"
-        form.CAvEve.Checked = True
+        form.CAcEve.Checked = True
         Click(form.BAcSet)
 
         form = Start()
@@ -257,7 +257,7 @@ Public Class eDocPrintProFormTests
         Assert.Equal(0, form.CAcTyp.SelectedIndex)
         Assert.Equal("/usr/bin/true", form.TAcPro.Text)
         Assert.Equal("%f", form.TAcCmd.Text)
-        Assert.True(form.CAvEve.Checked)
+        Assert.True(form.CAcEve.Checked)
     End Sub
 
     <Fact>
@@ -387,7 +387,7 @@ Public Class eDocPrintProFormTests
     Public Sub APrintedJobShowsItsStartAndEndEvents()
         Dim form = Start()
         Click(form.BAcGet)
-        form.CAvEve.Checked = True
+        form.CAcEve.Checked = True
         Click(form.BAcSet)
         Dim page As String = Path.GetTempFileName()
         IO.File.WriteAllText(page, "test page")
