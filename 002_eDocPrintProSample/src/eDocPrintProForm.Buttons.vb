@@ -11,16 +11,16 @@ Partial Friend Class eDocPrintProForm
     '==============================================================================
     Private WithEvents eDoc As Port
     '==============================================================================
-    Function GetInt(ByRef val_Renamed As TextBox, ByRef def As Short) As Short
+    Function GetInt(ByRef box As TextBox, ByRef def As Short) As Short
         ' Empty, non-numeric or out-of-range text (outside -32768 to 32767) falls back to the
         ' default, and the default is written back into the box so the user sees what was stored.
         ' For example, "abc" with default 300 stores 300.
         On Error GoTo L0
-        GetInt = CShort(val_Renamed.Text)
+        GetInt = CShort(box.Text)
         Exit Function
 L0:
         GetInt = def
-        val_Renamed.Text = CStr(def)
+        box.Text = CStr(def)
     End Function
     '==============================================================================
     Private Sub BAcGet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BAcGet.Click
@@ -171,9 +171,9 @@ L0:
     End Sub
     '==============================================================================
     Private Sub BGetLay_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BGetLay.Click
-        Dim sTmp As String
-        Dim dTmp As Double
-        Dim IndImp As Short
+        Dim sizeName As String
+        Dim paperHeight As Double
+        Dim IndSiz As Short
         If Not (LPrinters.Text = "") Then
             LayPg = eDoc.GetLayoutPage(LPrinters.Text)
             LayPg.ReadSettings()
@@ -183,16 +183,16 @@ L0:
             CPgOri.SelectedIndex = CInt(LayPg.paperOrientation)
             CPgShe.SelectedIndex = CInt(LayPg.pagesPerSheet)
             CPgSiz.Items.Clear()
-            Dim u As String = "mm"
-            Dim idim As Double
-            For IndImp = 1 To LayPg.GetPaperSizeCount
-                ' The count loop is 1-based but the paper size index is 0-based, so IndImp - 1 is
+            Dim sizeUnit As String = "mm"
+            Dim paperWidth As Double
+            For IndSiz = 1 To LayPg.GetPaperSizeCount
+                ' The count loop is 1-based but the paper size index is 0-based, so IndSiz - 1 is
                 ' used for both the lookup and the combo index.
-                LayPg.GetPaperSizeParams(IndImp - 1, sTmp, idim, dTmp, u)
-                CPgSiz.Items.Add(sTmp)
+                LayPg.GetPaperSizeParams(IndSiz - 1, sizeName, paperWidth, paperHeight, sizeUnit)
+                CPgSiz.Items.Add(sizeName)
                 ' The combo item is selected only if its name equals the current paper size name.
                 ' If no name matches, the selection stays cleared after Items.Clear.
-                If (sTmp = LayPg.paperSizeName) Then CPgSiz.SelectedIndex = IndImp - 1
+                If (sizeName = LayPg.paperSizeName) Then CPgSiz.SelectedIndex = IndSiz - 1
             Next
             ' The selection handler is run once more after the list is rebuilt, whether or not a
             ' matching size was found.

@@ -16,7 +16,7 @@ Public Class PrintDemo
     Private currentPrinter As String
     Private printing As Boolean
   
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PrintDemo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             port = New EDocPort.Port
@@ -54,15 +54,15 @@ Public Class PrintDemo
         layoutPage = port.GetLayoutPage(currentPrinter)
         layoutPage.ReadSettings()
 
-        Dim size As Double, index As Integer, name As String, units As String
+        Dim height As Double, index As Integer, name As String, units As String
         Dim width As Double
         Dim i As Short
 
         For i = 0 To layoutPage.GetPaperSizeCount - 1
             name = ""
             units = ""
-            layoutPage.GetPaperSizeParams(i, name, width, size, units)
-            index = comboBoxPapers.Items.Add(name + " (" + width.ToString + "x" + size.ToString + " " + units + ")")
+            layoutPage.GetPaperSizeParams(i, name, width, height, units)
+            index = comboBoxPapers.Items.Add(name + " (" + width.ToString + "x" + height.ToString + " " + units + ")")
             ' If no entry matches the current paper name, nothing is selected.
             If name = layoutPage.paperSizeName Then
                 comboBoxPapers.SelectedIndex = index
