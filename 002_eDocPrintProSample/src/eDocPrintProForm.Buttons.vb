@@ -146,9 +146,8 @@ L0:
     End Sub
     '==============================================================================
     Private Sub BGet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BGet.Click
-        Dim mPrinter As String = LPrinters.Text
         ' The settings are kept only in memory until BApply writes them back.
-        xmlString = eDoc.SettingsToXmlString(mPrinter)
+        xmlString = eDoc.SettingsToXmlString(LPrinters.Text)
     End Sub
     '==============================================================================
 

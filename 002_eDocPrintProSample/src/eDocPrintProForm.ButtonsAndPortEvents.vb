@@ -273,7 +273,6 @@ Partial Friend Class eDocPrintProForm
 		Dim name As String
 		Dim Printer As String
 		Dim i As Short
-		Dim nop As Short
 		CDlgOpen.Filter = "xml files|*.xml"
 		CDlgSave.Filter = "xml files|*.xml"
 		CDlgOpen.ShowDialog()
@@ -285,11 +284,10 @@ Partial Friend Class eDocPrintProForm
 			xmlString = eDoc.ReadXmlFromFile(CDlgOpen.FileName)
 			
 			name = eDoc.GetPrinterNameFromXmlString(xmlString)
-			nop = eDoc.GetPrintersCount
 			' GetPrintersCount is assumed to equal the number of items in LPrinters. The 1-based
 			' loop counter is shifted to the 0-based list index. If no printer name matches the
 			' XML, the selection stays unchanged.
-			For i = 1 To nop
+			For i = 1 To eDoc.GetPrintersCount
 				Printer = VB6.GetItemString(LPrinters, i - 1)
                 If Printer = name Then
                     LPrinters.SelectedIndex = i - 1
@@ -349,9 +347,8 @@ Partial Friend Class eDocPrintProForm
 			LayPg.paperSizeName = CPgSiz.Text
 			LayPg.pageResolution = CPgRes.SelectedIndex
 			LayPg.pageColor = CPgCol.SelectedIndex
-			' With Option Strict Off, False converts to 0 (Unchecked). Both Checked and
-			' Indeterminate therefore set the flag to 1.
-			If ApplicationSettings.CheckState <> False Then
+			' Both Checked and Indeterminate set the flag to 1.
+			If ApplicationSettings.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				LayPg.useApplicationPaperSettings = 1
 			Else
 				LayPg.useApplicationPaperSettings = 0
@@ -486,20 +483,19 @@ Partial Friend Class eDocPrintProForm
 		
 		number = eDoc.GetFileCount()
 		msg = TEvents.Text
-		' Chr(13) & Chr(10) is a CR LF line break. The end event is appended below the startDoc
-		' text in the box.
-		msg = msg & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "Event: endDoc  printer: " & eDoc.GetPrinterName()
+		' The end event is appended below the startDoc text in the box.
+		msg = msg & vbCrLf & vbCrLf & "Event: endDoc  printer: " & eDoc.GetPrinterName()
 		' With one file, GetFilePath takes no index. With several files, paths are fetched with
 		' 1-based indexes. A count of 0 also takes the Else branch: the loop is skipped and only
 		' the header line remains.
 		If number = 1 Then 
-			msg = msg & Chr(13) & Chr(10) & eDoc.GetFilePath()
+			msg = msg & vbCrLf & eDoc.GetFilePath()
 		Else
 			' In this branch the event text is replaced, so the startDoc lines and the endDoc
 			' header built above are dropped.
 			msg = eDoc.GetPrinterName() & " - endDoc"
 			For i = 1 To number
-				msg = msg & Chr(13) & Chr(10) & eDoc.GetFilePath(i)
+				msg = msg & vbCrLf & eDoc.GetFilePath(i)
 			Next
 		End If
 		TEvents.Text = msg
@@ -507,7 +503,7 @@ Partial Friend Class eDocPrintProForm
 
 	Private Sub eDoc_OnStartDocPort() Handles eDoc.OnStartDocPort
 		' Each new job overwrites the event box, so the log only ever holds the latest job.
-		TEvents.Text = "Event: startDoc  printer: " & eDoc.GetPrinterName() & Chr(13) & Chr(10) & _
+		TEvents.Text = "Event: startDoc  printer: " & eDoc.GetPrinterName() & vbCrLf & _
 					   "Doc name: " & eDoc.GetDocName() & _
 					   "  Job ID: " & eDoc.GetJobId()		
 	End Sub
